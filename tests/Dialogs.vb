@@ -1,0 +1,31 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Answers the modal forms (MsgBox included) that a test's call brings up: each new modal form on
+''' top gets the next action. Dispose the returned timer when the call is over.
+''' </summary>
+Module Dialogs
+    Function Answer(ParamArray actions() As Action(Of Form)) As Timer
+        Dim pending As New Queue(Of Action(Of Form))(actions)
+        Dim last As Form = Nothing
+        Dim tick As New Timer With {.Interval = 100}
+        AddHandler tick.Tick,
+            Sub()
+                Dim forms As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+                Dim top As Form = forms.LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                If top Is Nothing OrElse top Is last OrElse pending.Count = 0 Then Return
+                last = top
+                pending.Dequeue()(top)
+            End Sub
+        tick.Start()
+        Return tick
+    End Function
+
+    Sub Ok(ByVal f As Form)
+        f.DialogResult = DialogResult.OK
+    End Sub
+
+    Sub Cancel(ByVal f As Form)
+        f.DialogResult = DialogResult.Cancel
+    End Sub
+End Module
