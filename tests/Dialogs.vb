@@ -2,7 +2,8 @@
 
 ''' <summary>
 ''' Answers the modal forms (MsgBox included) that a test's call brings up: each new modal form on
-''' top gets the next action. Dispose the returned timer when the call is over.
+''' top gets the next action, and one beyond them is cancelled so that no test hangs. Dispose the
+''' returned timer when the call is over.
 ''' </summary>
 Module Dialogs
     Function Answer(ParamArray actions() As Action(Of Form)) As Timer
@@ -13,9 +14,13 @@ Module Dialogs
             Sub()
                 Dim forms As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
                 Dim top As Form = forms.LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                If top Is Nothing OrElse top Is last OrElse pending.Count = 0 Then Return
+                If top Is Nothing OrElse top Is last Then Return
                 last = top
-                pending.Dequeue()(top)
+                If pending.Count = 0 Then
+                    Cancel(top)
+                Else
+                    pending.Dequeue()(top)
+                End If
             End Sub
         tick.Start()
         Return tick
