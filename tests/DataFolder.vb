@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Runs a test in a new temporary working folder that holds, as the start command lays them out,
-''' the working data file made from src/asiData2122.sql and the empty despatch template.
+''' the working data file made from src/asiData2122.sql and the empty despatch template, with the
+''' pen drive E:\ plugged in.
 ''' </summary>
 Public MustInherit Class DataFolder
     Implements IDisposable
@@ -9,11 +10,13 @@ Public MustInherit Class DataFolder
     Protected Shared ReadOnly Tables As String() = ("tblASIFrame tblJoint tblKey tblScrutiny tblScrutinyPart1 BLOCK_C BLOCK_CFINAL BLOCK_D BLOCK_DFINAL " &
         "BLOCK_E BLOCK_EFINAL BLOCK_EFGH BLOCK_EFGHFINAL BLOCK_H BLOCK_HFINAL BLOCK_I BLOCK_IFINAL BLOCK_J BLOCK_JFINAL BLOCK_KL tdkl").Split(" "c)
     Private ReadOnly home As String = Environment.CurrentDirectory
+    Private ReadOnly penDrives As String = Environment.GetEnvironmentVariable("GALTADOR_PENDRIVES")
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "galtador-" & Guid.NewGuid().ToString("N"))
 
     Protected Sub New()
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
+        Environment.SetEnvironmentVariable("GALTADOR_PENDRIVES", "E:\")
         File.WriteAllBytes("c:\galtador\asi.accdb", New Byte() {})
         Sql(DataFile, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "asiData2122.sql")))
     End Sub
@@ -55,7 +58,11 @@ Public MustInherit Class DataFolder
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            f.Close()
+        Next
         Environment.CurrentDirectory = home
+        Environment.SetEnvironmentVariable("GALTADOR_PENDRIVES", penDrives)
         Directory.Delete(folder, True)
     End Sub
 End Class

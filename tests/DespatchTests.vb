@@ -30,6 +30,26 @@ Public Class DespatchTests
     End Sub
 
     <Fact>
+    Public Sub DespatchButtonWritesTheCheckedDsl()
+        AddDsls("101", "102")
+        Sql(DataFile, "UPDATE tblASIFrame SET YearOfReturn = '2021-22'")
+        Dim pickDrive = Sub(f As Form)
+                            CType(f, DialogSelectdrive).cmbTargetDrive.SelectedIndex = 0
+                            CType(f, DialogSelectdrive).OK_Button.PerformClick()
+                        End Sub
+        Dim checkOne = Sub(f As Form)
+                           CType(f, DialogSelectDSL).lvDSL.FindItemWithText("102").Checked = True
+                           CType(f, DialogSelectDSL).OK_Button.PerformClick()
+                       End Sub
+        form.Show()
+        Using Answer(pickDrive, Sub(f) CType(f, DialogSelectDSL).OK_Button.PerformClick(), AddressOf Ok, checkOne, AddressOf Ok)
+            form.Button2.PerformClick()
+        End Using
+        AssertDespatched("102")
+        Assert.Contains("SUCCESS", form.TextBox1.Text)
+    End Sub
+
+    <Fact>
     Public Sub ExistingFileIsAppendedToReplacedOrKept()
         AddDsls("101", "102", "103")
         Assert.True(Despatch({AddressOf Ok}, "101", "103"))

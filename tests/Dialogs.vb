@@ -16,11 +16,9 @@ Module Dialogs
                 Dim top As Form = forms.LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
                 If top Is Nothing OrElse top Is last Then Return
                 last = top
-                If pending.Count = 0 Then
-                    Cancel(top)
-                Else
-                    pending.Dequeue()(top)
-                End If
+                ' Run from the form's message loop, not in the tick: Mono fires no tick while a tick
+                ' handler runs, and the action may bring up another modal form.
+                top.BeginInvoke(If(pending.Count = 0, AddressOf Cancel, pending.Dequeue()), top)
             End Sub
         tick.Start()
         Return tick
