@@ -185,7 +185,7 @@ Public Class FormASIMasterModule
     ''' an error part way leaves the earlier tables already written.
     ''' </summary>
     Public Function CreateDSLTable(ByVal destdb As String, ByVal sourcedb As String, ByVal toAppend As Boolean) As Boolean
-        Dim con As OleDbConnection
+        Dim con As OleDbConnection = Nothing
         Dim cmd As OleDbCommand
         Dim i As Integer
         Dim strw As String
@@ -304,6 +304,7 @@ Public Class FormASIMasterModule
             Ok = True
 
         Catch ex As Exception
+            If con IsNot Nothing Then con.Dispose()
             MsgBox("Could not create database table. " & ex.Message, , "Database Creation Error")
         End Try
 
@@ -331,7 +332,7 @@ Public Class FormASIMasterModule
     ''' list are removed.
     ''' </summary>
     Function DeleteDSLTable(ByVal destdb As String, ByVal strWhere As String) As Boolean
-        Dim con As OleDbConnection
+        Dim con As OleDbConnection = Nothing
         Dim cmd As OleDbCommand
         Dim Ok As Boolean
 
@@ -426,6 +427,7 @@ Public Class FormASIMasterModule
             con = Nothing
             Ok = True
         Catch ex As Exception
+            If con IsNot Nothing Then con.Dispose()
             MsgBox("Could not create database table. " & ex.Message, , "Database Creation Error")
         End Try
 
