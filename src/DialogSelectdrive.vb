@@ -77,7 +77,7 @@ Public Class DialogSelectdrive
     End Function
 
 
-    Private Sub DataDriveSelectionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DialogSelectdrive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Select Drive for Merging"
         SetDrives()
     End Sub
