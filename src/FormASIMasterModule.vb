@@ -74,10 +74,8 @@ Public Class FormASIMasterModule
     Public Function DespatchFSU(ByRef tbox As TextBox) As Boolean
         Dim sdbloc, ddbloc, destdbloc, ddbName As String
         Dim ok, alreadyExists, dbAppend As Boolean
-        Dim itemToDel As ListViewItem
         Dim DbOpt As FormDBoption
         Dim E As Exception
-        Dim CDay As Date
 
         tbox.AppendText(vbCrLf & "Creating database for DSL  ..... Please wait" & vbCrLf)
         tbox.Refresh()
