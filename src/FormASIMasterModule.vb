@@ -452,7 +452,7 @@ Public Class FormASIMasterModule
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim dSelect As DialogSelectdrive
         Dim dsel As DialogSelectDSL
-        Dim itemToDel As ListViewItem
+        Dim dslItem As ListViewItem
         Dim ok As Boolean
         dSelect = New DialogSelectdrive
         dsel = New DialogSelectDSL
@@ -478,9 +478,9 @@ Public Class FormASIMasterModule
         ' A fresh list each run. Only checked items are despatched.
         sDsl = New List(Of String)
 
-        For Each itemToDel In dsel.lvDSL.Items
-            If itemToDel.Checked = True Then
-                sDsl.Add(itemToDel.Text)
+        For Each dslItem In dsel.lvDSL.Items
+            If dslItem.Checked = True Then
+                sDsl.Add(dslItem.Text)
             End If
         Next
         dsel.Dispose()
