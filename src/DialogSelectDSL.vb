@@ -63,25 +63,25 @@ Public Class DialogSelectDSL
         da.Dispose()
     End Sub
 
-    Public Sub InitListView(ByRef lvError As ListView)
+    Public Sub InitListView(ByRef lvDslList As ListView)
         Try
-            lvError.Items.Clear()
-            lvError.Columns.Clear()
-            lvError.View = View.Details
-            lvError.FullRowSelect = False
-            lvError.GridLines = True
-            lvError.Columns.Add("DSL")
-            lvError.Columns.Add("PSL")
-            lvError.Columns.Add("Name")
-            lvError.MultiSelect = True
+            lvDslList.Items.Clear()
+            lvDslList.Columns.Clear()
+            lvDslList.View = View.Details
+            lvDslList.FullRowSelect = False
+            lvDslList.GridLines = True
+            lvDslList.Columns.Add("DSL")
+            lvDslList.Columns.Add("PSL")
+            lvDslList.Columns.Add("Name")
+            lvDslList.MultiSelect = True
         Catch ex As Exception
         End Try
     End Sub
 
 
-    Public Sub AddList(ByRef lvErr As ListView, ByVal dsl As String, ByVal psl As String, ByVal name As String)
+    Public Sub AddList(ByRef lvDslList As ListView, ByVal dsl As String, ByVal psl As String, ByVal name As String)
 
-        If lvErr Is Nothing Then Exit Sub
+        If lvDslList Is Nothing Then Exit Sub
         Try
             Dim aList As New List(Of ListViewItem)
             Dim item As New ListViewItem
@@ -91,9 +91,9 @@ Public Class DialogSelectDSL
             item.SubItems.Add(name)
 
             aList.Add(item)
-            lvErr.Items.AddRange(aList.ToArray)
+            lvDslList.Items.AddRange(aList.ToArray)
             ' Widths are refitted after every row, so they end up fitting the longest values.
-            lvErr.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
+            lvDslList.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
         Catch ex As Exception
         End Try
     End Sub
